@@ -35,20 +35,21 @@ Public Class frmMain
         ' Cursor.Position is in screen coordinates, so the label's and form's locations plus a
         ' further 5 and 30 are subtracted before drawing on the label.
         Dim drawingOffset As New Point(lblDraw.Location.X + Me.Location.X + 5, lblDraw.Location.Y + Me.Location.Y + 30)
-        Dim bluePen As New Pen(Color.Blue, 3)
+        Using bluePen As New Pen(Color.Blue, 3), drawing As Graphics = lblDraw.CreateGraphics
 
-        point2 = Cursor.Position
-        lblDraw.CreateGraphics.DrawLine(bluePen, point1.X - drawingOffset.X, point1.Y - drawingOffset.Y, point2.X - drawingOffset.X, point2.Y - drawingOffset.Y)
+            point2 = Cursor.Position
+            drawing.DrawLine(bluePen, point1.X - drawingOffset.X, point1.Y - drawingOffset.Y, point2.X - drawingOffset.X, point2.Y - drawingOffset.Y)
+        End Using
     End Sub
 
     Public Sub CreateTrianglePoint3()
         Dim drawingOffset As New Point(lblDraw.Location.X + Me.Location.X + 5, lblDraw.Location.Y + Me.Location.Y + 30)
-        Dim redPen As New Pen(Color.Red, 3)
-        Dim greenPen As New Pen(Color.Green, 3)
+        Using redPen As New Pen(Color.Red, 3), greenPen As New Pen(Color.Green, 3), drawing As Graphics = lblDraw.CreateGraphics
 
-        point3 = Cursor.Position
-        lblDraw.CreateGraphics.DrawLine(redPen, point2.X - drawingOffset.X, point2.Y - drawingOffset.Y, Cursor.Position.X - drawingOffset.X, Cursor.Position.Y - drawingOffset.Y)
-        lblDraw.CreateGraphics.DrawLine(greenPen, Cursor.Position.X - drawingOffset.X, Cursor.Position.Y - drawingOffset.Y, point1.X - drawingOffset.X, point1.Y - drawingOffset.Y)
+            point3 = Cursor.Position
+            drawing.DrawLine(redPen, point2.X - drawingOffset.X, point2.Y - drawingOffset.Y, Cursor.Position.X - drawingOffset.X, Cursor.Position.Y - drawingOffset.Y)
+            drawing.DrawLine(greenPen, Cursor.Position.X - drawingOffset.X, Cursor.Position.Y - drawingOffset.Y, point1.X - drawingOffset.X, point1.Y - drawingOffset.Y)
+        End Using
     End Sub
 
     Public Sub GetTriangleStats(ByRef inArea As Double, ByRef inPerimeter As Double, ByRef inSide1 As Double, ByRef inSide2 As Double, ByRef inSide3 As Double)
@@ -86,6 +87,8 @@ Public Class frmMain
         txtSide1.Text = ""
         txtSide2.Text = ""
         txtSide3.Text = ""
-        lblDraw.CreateGraphics.Clear(Color.White)
+        Using drawing As Graphics = lblDraw.CreateGraphics
+            drawing.Clear(Color.White)
+        End Using
     End Sub
 End Class
