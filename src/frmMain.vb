@@ -67,10 +67,10 @@ Public Class frmMain
     End Function
 
     Public Function GetTriangleArea(ByVal a As Double, ByVal b As Double, ByVal c As Double) As Double
-        Dim inTicket As Double = (a + b + c) / 2
-        ' Heron's formula with half-perimeter s. Sides 3, 4, 5 give s = 6 and Sqrt(6*3*2*1) = 6.
+        Dim halfPerimeter As Double = (a + b + c) / 2
+        ' Heron's formula. Sides 3, 4, 5 give halfPerimeter = 6 and Sqrt(6*3*2*1) = 6.
         ' Three collinear clicks give an area of 0; Max keeps rounding below 0 from giving NaN.
-        Return Math.Sqrt(Math.Max(0, inTicket * (inTicket - a) * (inTicket - b) * (inTicket - c)))
+        Return Math.Sqrt(Math.Max(0, halfPerimeter * (halfPerimeter - a) * (halfPerimeter - b) * (halfPerimeter - c)))
     End Function
 
     Public Sub SetTriangleStats(inArea As Double, inPerimeter As Double, inSide1 As Double, inSide2 As Double, inSide3 As Double)
